@@ -27,4 +27,22 @@ Module modMain
         Return sLetter
     End Function
 
+    ''' <summary>
+    ''' Writes one line for each row of frmMain.List1, the chosen columns joined by sSeparator; the
+    ''' file is created or overwritten.
+    ''' </summary>
+    Public Sub SaveList(ByVal bPassword As Boolean, ByVal bPhonetic As Boolean, ByVal bHexadecimal As Boolean, ByVal sSeparator As String, ByVal sFile As String)
+        Using sw As New System.IO.StreamWriter(sFile, False)
+            For Each lstItem As ListViewItem In frmMain.List1.Items
+                Dim sColumns As New List(Of String)
+
+                If bPassword Then sColumns.Add(lstItem.Text)
+                If bPhonetic Then sColumns.Add(lstItem.SubItems(1).Text)
+                If bHexadecimal Then sColumns.Add(lstItem.SubItems(2).Text)
+
+                sw.WriteLine(String.Join(sSeparator, sColumns))
+            Next
+        End Using
+    End Sub
+
 End Module
