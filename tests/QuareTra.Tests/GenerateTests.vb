@@ -5,10 +5,8 @@ Public Class GenerateTests
     ''' wizard, the length and count typed in, Next to step 4, then Finish.
     ''' </summary>
     Friend Shared Function GenerateList(ByVal length As String, ByVal count As String) As Global.QuareTra.frmMain
-        Dim forms = Global.QuareTra.My.MyProject.Forms
-        forms.frmMain = Nothing
-        forms.frmMain.Show()
-        Dim wizard = forms.frmWizard
+        Dim main = MainWindowTests.ShowNewMainWindow()
+        Dim wizard = Global.QuareTra.My.MyProject.Forms.frmWizard
         wizard.Show()
         wizard.chkPasL.Checked = True
         wizard.chkPasN.Checked = True
@@ -21,7 +19,7 @@ Public Class GenerateTests
         wizard.txtPasQ.Text = count
         wizard.btnNext.PerformClick()
         Assert.True(wizard.IsDisposed)
-        Return forms.frmMain
+        Return main
     End Function
 
     <Fact>
@@ -47,11 +45,8 @@ Public Class GenerateTests
 
     <Fact>
     Public Sub FinishWithEmptySetShowsErrorAndMakesNoList()
-        Dim forms = Global.QuareTra.My.MyProject.Forms
-        forms.frmMain = Nothing
-        Dim main = forms.frmMain
-        main.Show()
-        Dim wizard = forms.frmWizard
+        Dim main = MainWindowTests.ShowNewMainWindow()
+        Dim wizard = Global.QuareTra.My.MyProject.Forms.frmWizard
         wizard.Show()
         For i = 1 To 3
             wizard.btnNext.PerformClick()

@@ -13,6 +13,15 @@ Public Class MainWindowTests
         AddHandler Application.Idle, handler
     End Sub
 
+    ''' <summary>
+    ''' Shows a new main window as the default instance, so that no earlier test's list remains.
+    ''' </summary>
+    Friend Shared Function ShowNewMainWindow() As Global.QuareTra.frmMain
+        Global.QuareTra.My.MyProject.Forms.frmMain = Nothing
+        Global.QuareTra.My.MyProject.Forms.frmMain.Show()
+        Return Global.QuareTra.My.MyProject.Forms.frmMain
+    End Function
+
     <Fact>
     Public Sub StartOpensMainWindowAndExitEndsProgram()
         Dim main As Global.QuareTra.frmMain = Nothing
@@ -35,9 +44,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MenuOpensEachFormAndItsButtonClosesIt()
         Dim forms = Global.QuareTra.My.MyProject.Forms
-        forms.frmMain = Nothing
-        Dim main = forms.frmMain
-        main.Show()
+        Dim main = ShowNewMainWindow()
         Assert.False(main.ExportToolStripMenuItem.Enabled)
         Assert.False(main.PanelList1.Visible)
 
