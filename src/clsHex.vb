@@ -22,6 +22,11 @@ Public Class clsHex
         Dim y1 As Integer
         HexVal = ""
 
+        If StringInput = "" Then
+            ' An empty string has no values to convert
+            Return ""
+        End If
+
         ASCIIstr = StringInput
 
         AsciiEncoder = New System.Text.ASCIIEncoding

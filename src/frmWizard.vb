@@ -190,6 +190,13 @@ Public Class frmWizard
             Exit Sub
         End If
 
+        Dim PassCount As Integer
+        If Not Integer.TryParse(cmbPasLength.Text, Nothing) OrElse Not Integer.TryParse(txtPasQ.Text, PassCount) OrElse PassCount < 0 Then
+            ' The length is not a whole number, or the number of passwords is not one of 0 or more
+            MsgBox("The length must be a whole number, and the number of passwords a whole number of 0 or more !", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
+            Exit Sub
+        End If
+
         ' Start to generate passwords
         StartTask()
 
@@ -274,12 +281,11 @@ Public Class frmWizard
         frmMain.ToolStripStatusLabel1.Text = "Generate passwords"
 
         Dim PassCharacters As String = txtAllChars.Text
-        ' The text is converted implicitly, so non-numeric input throws. A count of 0 makes the
+        ' btnNext_Click has checked that both texts are whole numbers. A count of 0 makes the
         ' loop run no times and leaves the list empty.
         Dim PassNumber As Integer = txtPasQ.Text
 
-        ' The combo is editable, so typed text also reaches this implicit conversion and fails the
-        ' same way when it is not a number.
+        ' The combo is editable, so typed text reaches this conversion too.
         sPass.MaxLength = cmbPasLength.Text
         sPass.CharacterSet = PassCharacters
 
@@ -292,6 +298,7 @@ Public Class frmWizard
         ' For a count of 3, Value goes 2, 3, 3, so the bar is full before the last item.
         frmMain.ToolStripProgressBar1.Minimum = 1
         frmMain.ToolStripProgressBar1.Maximum = PassNumber
+        frmMain.ToolStripProgressBar1.Value = frmMain.ToolStripProgressBar1.Minimum
         frmMain.ToolStripProgressBar1.Visible = True
 
         frmMain.ToolStripProgressBar1.Visible = True

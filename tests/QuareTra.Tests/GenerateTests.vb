@@ -43,11 +43,18 @@ Public Class GenerateTests
         main.Close()
     End Sub
 
-    <Fact>
-    Public Sub FinishWithEmptySetShowsErrorAndMakesNoList()
+    <Theory>
+    <InlineData(False, "4", "20")>
+    <InlineData(True, "4", "")>
+    <InlineData(True, "4", "-1")>
+    <InlineData(True, "eight", "20")>
+    Public Sub FinishWithEmptySetOrBadNumberShowsErrorAndMakesNoList(ByVal lower As Boolean, ByVal length As String, ByVal count As String)
         Dim main = MainWindowTests.ShowNewMainWindow()
         Dim wizard = Global.QuareTra.My.MyProject.Forms.frmWizard
         wizard.Show()
+        wizard.chkPasL.Checked = lower
+        wizard.cmbPasLength.Text = length
+        wizard.txtPasQ.Text = count
         For i = 1 To 3
             wizard.btnNext.PerformClick()
         Next

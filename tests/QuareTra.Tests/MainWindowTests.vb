@@ -14,9 +14,11 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>
-    ''' Shows a new main window as the default instance, so that no earlier test's list remains.
+    ''' Shows a new main window as the default instance, so that no earlier test's list remains,
+    ''' and drops the default wizard, so that none left open by a failed test is reused.
     ''' </summary>
     Friend Shared Function ShowNewMainWindow() As Global.QuareTra.frmMain
+        Global.QuareTra.My.MyProject.Forms.frmWizard = Nothing
         Global.QuareTra.My.MyProject.Forms.frmMain = Nothing
         Global.QuareTra.My.MyProject.Forms.frmMain.Show()
         Return Global.QuareTra.My.MyProject.Forms.frmMain
