@@ -2,7 +2,7 @@ Public Class frmExport
     Dim sSeparator As String
     Dim sFile As String
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
         sSeparator = txtSeparator.Text
         ' A blank separator becomes a space, as the label on the form says.
         If sSeparator = "" Then
@@ -15,7 +15,7 @@ Public Class frmExport
         Me.Close()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 
