@@ -27,9 +27,9 @@ Partial Class frmExport
         Me.txtFileLocation = New System.Windows.Forms.TextBox
         Me.btnBrowseFile = New System.Windows.Forms.Button
         Me.txtSeparator = New System.Windows.Forms.TextBox
-        Me.chk3 = New System.Windows.Forms.CheckBox
-        Me.chk2 = New System.Windows.Forms.CheckBox
-        Me.chk1 = New System.Windows.Forms.CheckBox
+        Me.chkHexadecimal = New System.Windows.Forms.CheckBox
+        Me.chkPhonetic = New System.Windows.Forms.CheckBox
+        Me.chkPassword = New System.Windows.Forms.CheckBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.btnExport = New System.Windows.Forms.Button
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
@@ -42,9 +42,9 @@ Partial Class frmExport
         Me.GroupBox1.Controls.Add(Me.txtFileLocation)
         Me.GroupBox1.Controls.Add(Me.btnBrowseFile)
         Me.GroupBox1.Controls.Add(Me.txtSeparator)
-        Me.GroupBox1.Controls.Add(Me.chk3)
-        Me.GroupBox1.Controls.Add(Me.chk2)
-        Me.GroupBox1.Controls.Add(Me.chk1)
+        Me.GroupBox1.Controls.Add(Me.chkHexadecimal)
+        Me.GroupBox1.Controls.Add(Me.chkPhonetic)
+        Me.GroupBox1.Controls.Add(Me.chkPassword)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 12)
         Me.GroupBox1.Name = "GroupBox1"
@@ -77,38 +77,38 @@ Partial Class frmExport
         Me.txtSeparator.Size = New System.Drawing.Size(52, 20)
         Me.txtSeparator.TabIndex = 3
         '
-        'chk3
+        'chkHexadecimal
         '
-        Me.chk3.AutoSize = True
-        Me.chk3.Location = New System.Drawing.Point(6, 89)
-        Me.chk3.Name = "chk3"
-        Me.chk3.Size = New System.Drawing.Size(87, 17)
-        Me.chk3.TabIndex = 2
-        Me.chk3.Text = "Hexadecimal"
-        Me.chk3.UseVisualStyleBackColor = True
+        Me.chkHexadecimal.AutoSize = True
+        Me.chkHexadecimal.Location = New System.Drawing.Point(6, 89)
+        Me.chkHexadecimal.Name = "chkHexadecimal"
+        Me.chkHexadecimal.Size = New System.Drawing.Size(87, 17)
+        Me.chkHexadecimal.TabIndex = 2
+        Me.chkHexadecimal.Text = "Hexadecimal"
+        Me.chkHexadecimal.UseVisualStyleBackColor = True
         '
-        'chk2
+        'chkPhonetic
         '
-        Me.chk2.AutoSize = True
-        Me.chk2.Location = New System.Drawing.Point(6, 66)
-        Me.chk2.Name = "chk2"
-        Me.chk2.Size = New System.Drawing.Size(68, 17)
-        Me.chk2.TabIndex = 1
-        Me.chk2.Text = "Phonetic"
-        Me.chk2.UseVisualStyleBackColor = True
+        Me.chkPhonetic.AutoSize = True
+        Me.chkPhonetic.Location = New System.Drawing.Point(6, 66)
+        Me.chkPhonetic.Name = "chkPhonetic"
+        Me.chkPhonetic.Size = New System.Drawing.Size(68, 17)
+        Me.chkPhonetic.TabIndex = 1
+        Me.chkPhonetic.Text = "Phonetic"
+        Me.chkPhonetic.UseVisualStyleBackColor = True
         '
-        'chk1
+        'chkPassword
         '
-        Me.chk1.AutoSize = True
-        Me.chk1.Checked = True
-        Me.chk1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chk1.Enabled = False
-        Me.chk1.Location = New System.Drawing.Point(6, 43)
-        Me.chk1.Name = "chk1"
-        Me.chk1.Size = New System.Drawing.Size(72, 17)
-        Me.chk1.TabIndex = 0
-        Me.chk1.Text = "Password"
-        Me.chk1.UseVisualStyleBackColor = True
+        Me.chkPassword.AutoSize = True
+        Me.chkPassword.Checked = True
+        Me.chkPassword.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkPassword.Enabled = False
+        Me.chkPassword.Location = New System.Drawing.Point(6, 43)
+        Me.chkPassword.Name = "chkPassword"
+        Me.chkPassword.Size = New System.Drawing.Size(72, 17)
+        Me.chkPassword.TabIndex = 0
+        Me.chkPassword.Text = "Password"
+        Me.chkPassword.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -157,9 +157,9 @@ Partial Class frmExport
 
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents chk3 As System.Windows.Forms.CheckBox
-    Friend WithEvents chk2 As System.Windows.Forms.CheckBox
-    Friend WithEvents chk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHexadecimal As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPhonetic As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPassword As System.Windows.Forms.CheckBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtSeparator As System.Windows.Forms.TextBox
     Friend WithEvents btnExport As System.Windows.Forms.Button

@@ -9,9 +9,9 @@ Public Class frmExport
             sSeparator = " "
         End If
 
-        ' The password column is always included, because chk1 is checked and disabled. The path
+        ' The password column is always included, because chkPassword is checked and disabled. The path
         ' comes from sFile, set at load or by Browse, not read again from the text box.
-        SaveList(chk1.Checked, chk2.Checked, chk3.Checked, sSeparator, sFile)
+        SaveList(chkPassword.Checked, chkPhonetic.Checked, chkHexadecimal.Checked, sSeparator, sFile)
         Me.Close()
     End Sub
 

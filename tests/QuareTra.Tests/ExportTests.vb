@@ -8,8 +8,8 @@ Public Class ExportTests
         Dim form = Global.QuareTra.My.MyProject.Forms.frmExport
         form.txtFileLocation.Text = file
         form.Show()
-        form.chk2.Checked = phonetic
-        form.chk3.Checked = hexadecimal
+        form.chkPhonetic.Checked = phonetic
+        form.chkHexadecimal.Checked = hexadecimal
         form.txtSeparator.Text = separator
         form.btnExport.PerformClick()
         Assert.True(form.IsDisposed)

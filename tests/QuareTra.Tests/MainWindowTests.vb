@@ -71,7 +71,7 @@ Public Class MainWindowTests
         main.RefreshMenu("generate")
         Assert.True(main.ExportToolStripMenuItem.Enabled)
         WhenIdle(Sub()
-                     shown = forms.frmExport.Visible AndAlso forms.frmExport.chk1.Checked
+                     shown = forms.frmExport.Visible AndAlso forms.frmExport.chkPassword.Checked
                      forms.frmExport.btnCancel.PerformClick()
                  End Sub)
         main.ExportToolStripMenuItem.PerformClick()
