@@ -1,6 +1,6 @@
 Public Class frmWizard
 
-    Private sPass As New clsGenerator
+    Private PassGenerator As New clsGenerator
     Private CurrentStep As Integer
 
     Private StringToHex As New clsHex
@@ -115,7 +115,7 @@ Public Class frmWizard
     ''' Rebuilding the set from the checkboxes throws away any characters the user typed into
     ''' txtAllChars, so manual edits must come after the last checkbox change.
     ''' </summary>
-    Private Sub ShowStep1()
+    Private Sub BuildCharacterSet()
         Dim sResult As String = ""
 
         txtAllChars.Text = ""
@@ -206,19 +206,19 @@ Public Class frmWizard
     End Sub
 
     Private Sub chkPasL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPasL.CheckedChanged
-        ShowStep1()
+        BuildCharacterSet()
     End Sub
 
     Private Sub chkPasU_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPasU.CheckedChanged
-        ShowStep1()
+        BuildCharacterSet()
     End Sub
 
     Private Sub chkPasN_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPasN.CheckedChanged
-        ShowStep1()
+        BuildCharacterSet()
     End Sub
 
     Private Sub chkPasS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPasS.CheckedChanged
-        ShowStep1()
+        BuildCharacterSet()
     End Sub
 
     ''' <summary>
@@ -286,8 +286,8 @@ Public Class frmWizard
         Dim PassNumber As Integer = txtPasQ.Text
 
         ' The combo is editable, so typed text reaches this conversion too.
-        sPass.MaxLength = cmbPasLength.Text
-        sPass.CharacterSet = PassCharacters
+        PassGenerator.MaxLength = cmbPasLength.Text
+        PassGenerator.CharacterSet = PassCharacters
 
         ' The options are captured once here. AddPasswordInList reads these fields, not the
         ' checkboxes.
@@ -310,7 +310,7 @@ Public Class frmWizard
         For i = 1 To PassNumber
 
             ' Add this password into the list
-            AddPasswordInList(sPass.Create)
+            AddPasswordInList(PassGenerator.Create)
 
             ' Update the status of the progressbar
             If frmMain.ToolStripProgressBar1.Value + 1 < frmMain.ToolStripProgressBar1.Maximum Then
