@@ -14,12 +14,11 @@ Public Class clsHex
         Dim IntAsciiValue As Double
         Dim TempString As String
         Dim HexVal As String
-        Dim Octect As Integer = 0
+        Dim DigitCount As Integer = 0
         Dim Bytes() As Byte
         Dim AsciiEncoder As System.Text.ASCIIEncoding
         Dim X, Y As Integer
         Dim CharValue As Decimal
-        Dim y1 As Integer
         HexVal = ""
 
         If StringInput = "" Then
@@ -61,8 +60,8 @@ Public Class clsHex
 
             Do While IntAsciiValue > 0
                 ' Values stay at or below 127, so no value needs more than two digits.
-                If Octect = 2 Then
-                    Octect = 0
+                If DigitCount = 2 Then
+                    DigitCount = 0
                 End If
                 ' Each pass takes off the lowest hex digit; for 65, 65/16 = 4.0625 and 0.0625 * 16
                 ' = 1.
@@ -103,7 +102,7 @@ Public Class clsHex
                     Case Is = 15
                         HexVal = "F" & HexVal
                 End Select
-                Octect = Octect + 1
+                DigitCount = DigitCount + 1
                 ' Keeps only the quotient; for 65 that leaves 4, which becomes the next digit,
                 ' giving "41".
                 IntAsciiValue = Int(IntAsciiValue)
@@ -111,8 +110,7 @@ Public Class clsHex
 
 
             ' A single digit is padded, so 10 gives "0A" rather than "A".
-            y1 = Octect
-            Select Case y1
+            Select Case DigitCount
                 Case 1
                     HexVal = "0" & HexVal
                 Case Is = 2
@@ -128,7 +126,7 @@ Public Class clsHex
             TempString = Nothing
             ' Nullify the temp so we can concantenate characters together
             'again
-            Octect = 0
+            DigitCount = 0
             ' Reset here, or the next value would add onto this one.
             HexVal = Nothing
 
