@@ -228,13 +228,12 @@ Public Class frmWizard
     Private Sub AddPasswordInList(ByVal Pass As String)
         'Add this password in the list + phonetic and hexadecimal values
         Dim lstItem As New ListViewItem
-        Dim PassLen As Integer = Pass.Length
         Dim LetterResult, PhoneticResult, HexadecimalResult As String
 
         PhoneticResult = ""
         HexadecimalResult = ""
 
-        For i = 0 To PassLen - 1
+        For i = 0 To Pass.Length - 1
 
             If CreatePhonetic = True Then
                 ' Create phonetic
@@ -280,14 +279,13 @@ Public Class frmWizard
 
         frmMain.ToolStripStatusLabel1.Text = "Generate passwords"
 
-        Dim PassCharacters As String = txtAllChars.Text
         ' btnNext_Click has checked that both texts are whole numbers. A count of 0 makes the
         ' loop run no times and leaves the list empty.
         Dim PassNumber As Integer = txtPasQ.Text
 
         ' The combo is editable, so typed text reaches this conversion too.
         PassGenerator.MaxLength = cmbPasLength.Text
-        PassGenerator.CharacterSet = PassCharacters
+        PassGenerator.CharacterSet = txtAllChars.Text
 
         ' The options are captured once here. AddPasswordInList reads these fields, not the
         ' checkboxes.
@@ -299,8 +297,6 @@ Public Class frmWizard
         frmMain.ToolStripProgressBar1.Minimum = 1
         frmMain.ToolStripProgressBar1.Maximum = PassNumber
         frmMain.ToolStripProgressBar1.Value = frmMain.ToolStripProgressBar1.Minimum
-        frmMain.ToolStripProgressBar1.Visible = True
-
         frmMain.ToolStripProgressBar1.Visible = True
 
         ' Hide the wizard
