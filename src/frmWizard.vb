@@ -133,7 +133,7 @@ Public Class frmWizard
         End If
 
         If chkPasS.Checked = True Then
-            sResult = sResult + "`~!@#$%^&*()-_=+[]{}\|;:',<.>/?"
+            sResult = sResult + SpecialCharacters
         End If
 
         txtAllChars.Text = sResult

@@ -4,7 +4,7 @@ Module modMain
     Private ReadOnly DigitWords() As String = {"zero", "one", "two", "three", "four", "five", "six", "seven", "eight", "nine"}
 
     ' The wizard's special set, and the name of each of its characters in the same order.
-    Private Const SpecialCharacters As String = "`~!@#$%^&*()-_=+[]{}\|;:',<.>/?"
+    Public Const SpecialCharacters As String = "`~!@#$%^&*()-_=+[]{}\|;:',<.>/?"
     Private ReadOnly SpecialWords() As String = {"grave accent", "tilde", "exclamation mark", "at", "hash", "dollar", "percent", "caret", "ampersand", "asterisk", "left parenthesis", "right parenthesis", "hyphen", "underscore", "equals", "plus", "left bracket", "right bracket", "left brace", "right brace", "backslash", "vertical bar", "semicolon", "colon", "apostrophe", "comma", "less than", "period", "greater than", "slash", "question mark"}
 
     ''' <summary>
