@@ -13,6 +13,7 @@ Module modMain
     ''' </summary>
     Public Function GenerateWord(ByVal sLetter As String) As String
         Dim c As Char = sLetter(0)
+        Dim iSpecial As Integer = SpecialCharacters.IndexOf(c)
 
         If c >= "a"c AndAlso c <= "z"c Then
             Return LetterWords(AscW(c) - AscW("a"c))
@@ -20,8 +21,8 @@ Module modMain
             Return LetterWords(AscW(c) - AscW("A"c)).ToUpper
         ElseIf c >= "0"c AndAlso c <= "9"c Then
             Return DigitWords(AscW(c) - AscW("0"c))
-        ElseIf SpecialCharacters.IndexOf(c) >= 0 Then
-            Return SpecialWords(SpecialCharacters.IndexOf(c))
+        ElseIf iSpecial >= 0 Then
+            Return SpecialWords(iSpecial)
         End If
 
         Return sLetter
